@@ -1,0 +1,194 @@
+Public Class MAIN
+    Public Property PRETESTING As Object
+
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        PRETESTING = False
+        Package_Process.Value = 0
+        ActionButton_Do.Text = "Run HotFix"
+
+        Prompt_Text.Visible = True
+
+        UpdateLabel(Prompt_Text, "Running Tests")
+        PRETESTING = True
+
+
+        Package_Process.Value = 10
+        UpdateLabel(REQ_Memory, "No Memory Requirments")
+        REQ_Memory_Icon.Image = My.Resources.Checkmark
+
+
+        UpdateLabel(REQ_WINVersion, "Windows 7 or Newer")
+        Package_Process.Value = 20
+
+        ' Version 6.1 is Windows 7, so Windows 7 and every later version pass.
+        If System.Environment.OSVersion.Version >= New Version("6.1") Then
+            'OS Tests
+            PRETESTING = True
+            REQ_WINVersion_Icon.Image = My.Resources.Checkmark
+        Else
+            PRETESTING = False
+            REQ_WINVersion_Icon.Image = My.Resources.Xmark
+
+        End If
+
+        ' Only the OS check decides this flag, because the memory row is always marked passed. The
+        ' button starts disabled in the designer and is enabled only here.
+        If PRETESTING Then
+            UpdateLabel(Prompt_Text, "Ready To Run HotFix")
+            ActionButton_Do.Enabled = True
+
+        Else
+
+            UpdateLabel(Prompt_Text, "Cannot Run On Your Computer")
+            ActionButton_Do.Enabled = False
+        End If
+
+        Console.WriteLine("Operation System Information")
+        Console.WriteLine("----------------------------")
+        Console.WriteLine("OSVersion = {0}", Environment.OSVersion)
+        Console.WriteLine("OSVersion = {0}", Environment.OSVersion.Version)
+        Console.WriteLine("Version = {0}", Environment.Version)
+        Console.WriteLine("SysDirectory = {0}", Environment.SystemDirectory)
+        Console.WriteLine("Is64Bit = {0}", Environment.Is64BitOperatingSystem)
+
+
+    End Sub
+
+    Private Sub Label1_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub ActionButton_Do_Click(sender As Object, e As EventArgs) Handles ActionButton_Do.Click
+
+        Dim timer As Timers.Timer = New Timers.Timer()
+        Dim work As Working = New Working()
+        Console.WriteLine("Appling HotFix Payload")
+        Package_Process.Value = 30
+        ActionButton_Do.Text = "Running"
+        ActionButton_Do.Enabled = False
+
+        Threading.Thread.Sleep(1000)
+        work.Show()
+
+        UpdateLabel(Prompt_Text, "Preparing Payload(s)")
+        Package_Process.Value = 32
+
+        UpdateLabel(Prompt_Text, "Writing Payload(s)")
+        Package_Process.Value = 35
+
+        If FileIO.FileSystem.DirectoryExists("C:\RendarenHotFix") = False Then
+            FileIO.FileSystem.CreateDirectory("C:\RendarenHotFix")
+        End If
+
+        ' The last argument appends to the file, so the file must not exist yet. Removing the
+        ' folder at cleanup and again on close keeps it from lasting between runs.
+        FileIO.FileSystem.WriteAllText("C:\RendarenHotFix\Rendaren.Payload1.cmd", My.Resources.payload_1, True)
+
+        Threading.Thread.Sleep(1000)
+
+        UpdateLabel(Prompt_Text, "Running Payload(s)")
+        Package_Process.Value = 40
+
+        Threading.Thread.Sleep(500)
+
+
+        UpdateLabel(Prompt_Text, "Applying Regitry Changes")
+        Package_Process.Value = 42
+
+        Threading.Thread.Sleep(500)
+
+        RunCMDCom("C:\RendarenHotFix\Rendaren.Payload1.cmd", "", False)
+
+        Package_Process.Value = 44
+        Package_Process.Value = 46
+        Package_Process.Value = 50
+        Package_Process.Value = 55
+        Package_Process.Value = 60
+        Package_Process.Value = 65
+
+        Threading.Thread.Sleep(500)
+        Package_Process.Value = 70
+        Threading.Thread.Sleep(500)
+
+        work.Hide()
+
+        Package_Process.Value = 75
+
+        Threading.Thread.Sleep(500)
+        Package_Process.Value = 80
+
+        UpdateLabel(Prompt_Text, "Cleaning Up")
+
+        ' Deletion errors are ignored here because CloseApplication tries the deletion again when
+        ' the app closes.
+        Try
+            FileIO.FileSystem.DeleteDirectory("C:\RendarenHotFix", FileIO.DeleteDirectoryOption.DeleteAllContents)
+        Catch ex As Exception
+        End Try
+
+        Threading.Thread.Sleep(1500)
+        Package_Process.Value = 100
+        UpdateLabel(Prompt_Text, "Done")
+        UpdateButtonText(ActionButton_Do, "Done")
+
+        ' The app closes 5000 ms, or 5 s, after "Done" is shown.
+        timer.Interval = 5000
+        timer.Enabled = True
+        timer.Start()
+        AddHandler timer.Elapsed, AddressOf CloseApplication
+
+    End Sub
+
+    Private Sub CloseApplication()
+        Try
+            FileIO.FileSystem.DeleteDirectory("C:\RendarenHotFix", FileIO.DeleteDirectoryOption.DeleteAllContents)
+        Catch ex As Exception
+        End Try
+
+        Application.Exit()
+    End Sub
+
+    Private Sub MAIN_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        CloseApplication()
+    End Sub
+
+    ''' <summary>
+    ''' Refresh repaints at once because the click handler holds the UI thread with Sleep calls, so
+    ''' normal painting would not happen until it returns.
+    ''' </summary>
+    Private Sub UpdateLabel(TB As Label, text As String)
+        TB.Text = text
+        TB.Refresh()
+
+    End Sub
+
+    Private Sub UpdateButtonText(TB As Button, text As String)
+        TB.Text = text
+        TB.Refresh()
+
+    End Sub
+
+    Public Sub RunCMDCom(ByVal command As String, ByVal arguments As String, ByVal permanent As Boolean)
+
+        Dim p As Process = New Process()
+
+        Dim pi As New ProcessStartInfo()
+
+        ' /C closes cmd when the script ends, while /K keeps it open. With a hidden window and
+        ' WaitForExit, /K would never return. Example: " /C C:\RendarenHotFix\Rendaren.Payload1.cmd
+        ' " for empty arguments.
+        pi.Arguments = " " + If(permanent = True, "/K", "/C") + " " + command + " " + arguments
+        pi.FileName = "cmd.exe"
+        pi.WindowStyle = ProcessWindowStyle.Hidden
+        ' The runas verb asks for elevation through the UAC prompt.
+        pi.Verb = "runas"
+        p.StartInfo = pi
+        p.Start()
+        ' This blocks until the script finishes, so cleanup never deletes the script while it is
+        ' still running.
+        p.WaitForExit()
+
+    End Sub
+
+End Class
