@@ -1,0 +1,3 @@
+Public Class Working
+
+End Class
