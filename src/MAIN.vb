@@ -150,7 +150,8 @@ Public Class MAIN
     End Sub
 
     Private Sub MAIN_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        CloseApplication()
+        ' Application.Exit raises FormClosing again, after CloseApplication has run.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then CloseApplication()
     End Sub
 
     ''' <summary>

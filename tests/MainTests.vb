@@ -14,4 +14,21 @@ Public Class MainTests
         form.Hide()
     End Sub
 
+    <Fact>
+    Public Sub CloseRemovesTheFolderAndEndsTheProgram()
+        FileIO.FileSystem.CreateDirectory("C:\RendarenHotFix")
+        FileIO.FileSystem.WriteAllText("C:\RendarenHotFix\stale.cmd", "@echo off", False)
+        Dim form As New MAIN()
+        form.Show()
+        form.Close()
+        Assert.False(FileIO.FileSystem.DirectoryExists("C:\RendarenHotFix"))
+        Assert.True(form.IsDisposed)
+
+        ' With no folder left, CloseApplication's deletion error is ignored.
+        Dim again As New MAIN()
+        again.Show()
+        again.Close()
+        Assert.True(again.IsDisposed)
+    End Sub
+
 End Class
