@@ -31,4 +31,28 @@ Public Class MainTests
         Assert.True(again.IsDisposed)
     End Sub
 
+    <Fact>
+    Public Sub RunHotFixRunsThePayloadCleansUpAndCloses()
+        IO.File.Delete("cmd.exe.log")
+        Dim form As New MAIN()
+        form.Show()
+        CType(form.Controls("ActionButton_Do"), Button).PerformClick()
+
+        Assert.Equal("Done", form.Controls("Prompt_Text").Text)
+        Assert.Equal("Done", form.Controls("ActionButton_Do").Text)
+        Assert.Equal(100, CType(form.Controls("Package_Process"), ProgressBar).Value)
+        Assert.False(FileIO.FileSystem.DirectoryExists("C:\RendarenHotFix"))
+        Dim log As String = IO.File.ReadAllText("cmd.exe.log")
+        Assert.Contains("/C C:/RendarenHotFix/Rendaren.Payload1.cmd", log)
+        For Each version In {"15.0", "16.0"}
+            Assert.Contains("reg add ""HKCU\Software\Microsoft\Office\" & version & "\Common\Contactcard"" /v TurnOnLegacyGALDialog /t REG_DWORD /d 1 /f", log)
+        Next
+
+        Dim deadline As Date = Date.Now.AddSeconds(10)
+        While Not form.IsDisposed AndAlso Date.Now < deadline
+            Application.DoEvents()
+        End While
+        Assert.True(form.IsDisposed)
+    End Sub
+
 End Class
