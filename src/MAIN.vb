@@ -1,5 +1,8 @@
 Public Class MAIN
     Public Property PRETESTING As Object
+    ' The script is run with administrator rights, so it goes in the user's own temporary folder,
+    ' which other users cannot write to as they can to a new folder under the drive root.
+    Private ReadOnly PayloadFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "RendarenHotFix")
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -77,13 +80,12 @@ Public Class MAIN
         UpdateLabel(Prompt_Text, "Writing Payload(s)")
         Package_Process.Value = 35
 
-        If FileIO.FileSystem.DirectoryExists("C:\RendarenHotFix") = False Then
-            FileIO.FileSystem.CreateDirectory("C:\RendarenHotFix")
+        If FileIO.FileSystem.DirectoryExists(PayloadFolder) = False Then
+            FileIO.FileSystem.CreateDirectory(PayloadFolder)
         End If
 
-        ' The last argument appends to the file, so the file must not exist yet. Removing the
-        ' folder at cleanup and again on close keeps it from lasting between runs.
-        FileIO.FileSystem.WriteAllText("C:\RendarenHotFix\Rendaren.Payload1.cmd", My.Resources.payload_1, True)
+        ' The last argument, False, replaces what a failed earlier run may have left in the file.
+        FileIO.FileSystem.WriteAllText(IO.Path.Combine(PayloadFolder, "Rendaren.Payload1.cmd"), My.Resources.payload_1, False)
 
         Threading.Thread.Sleep(1000)
 
@@ -98,7 +100,13 @@ Public Class MAIN
 
         Threading.Thread.Sleep(500)
 
-        RunCMDCom("C:\RendarenHotFix\Rendaren.Payload1.cmd", "", False)
+        Try
+            RunCMDCom("""" + IO.Path.Combine(PayloadFolder, "Rendaren.Payload1.cmd") + """", "", False)
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Start throws this when the user refuses the elevation prompt: remove the script and close.
+            CloseApplication()
+            Return
+        End Try
 
         Package_Process.Value = 44
         Package_Process.Value = 46
@@ -123,7 +131,7 @@ Public Class MAIN
         ' Deletion errors are ignored here because CloseApplication tries the deletion again when
         ' the app closes.
         Try
-            FileIO.FileSystem.DeleteDirectory("C:\RendarenHotFix", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            FileIO.FileSystem.DeleteDirectory(PayloadFolder, FileIO.DeleteDirectoryOption.DeleteAllContents)
         Catch ex As Exception
         End Try
 
@@ -132,8 +140,10 @@ Public Class MAIN
         UpdateLabel(Prompt_Text, "Done")
         UpdateButtonText(ActionButton_Do, "Done")
 
-        ' The app closes 5000 ms, or 5 s, after "Done" is shown.
+        ' The app closes 5000 ms, or 5 s, after "Done" is shown, once and on the form's own thread.
         timer.Interval = 5000
+        timer.AutoReset = False
+        timer.SynchronizingObject = Me
         timer.Enabled = True
         timer.Start()
         AddHandler timer.Elapsed, AddressOf CloseApplication
@@ -142,7 +152,7 @@ Public Class MAIN
 
     Private Sub CloseApplication()
         Try
-            FileIO.FileSystem.DeleteDirectory("C:\RendarenHotFix", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            FileIO.FileSystem.DeleteDirectory(PayloadFolder, FileIO.DeleteDirectoryOption.DeleteAllContents)
         Catch ex As Exception
         End Try
 
@@ -177,7 +187,7 @@ Public Class MAIN
         Dim pi As New ProcessStartInfo()
 
         ' /C closes cmd when the script ends, while /K keeps it open. With a hidden window and
-        ' WaitForExit, /K would never return. Example: " /C C:\RendarenHotFix\Rendaren.Payload1.cmd
+        ' WaitForExit, /K would never return. Example: " /C "%TEMP%\RendarenHotFix\Rendaren.Payload1.cmd"
         ' " for empty arguments.
         pi.Arguments = " " + If(permanent = True, "/K", "/C") + " " + command + " " + arguments
         pi.FileName = "cmd.exe"
@@ -189,6 +199,7 @@ Public Class MAIN
         ' This blocks until the script finishes, so cleanup never deletes the script while it is
         ' still running.
         p.WaitForExit()
+        p.Dispose()
 
     End Sub
 
