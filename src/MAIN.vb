@@ -3,6 +3,7 @@ Public Class MAIN
     ' The script is run with administrator rights, so it goes in the user's own temporary folder,
     ' which other users cannot write to as they can to a new folder under the drive root.
     Private ReadOnly PayloadFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "RendarenHotFix")
+    Private ReadOnly PayloadScript As String = IO.Path.Combine(PayloadFolder, "Rendaren.Payload1.cmd")
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -85,7 +86,7 @@ Public Class MAIN
         End If
 
         ' The last argument, False, replaces what a failed earlier run may have left in the file.
-        FileIO.FileSystem.WriteAllText(IO.Path.Combine(PayloadFolder, "Rendaren.Payload1.cmd"), My.Resources.payload_1, False)
+        FileIO.FileSystem.WriteAllText(PayloadScript, My.Resources.payload_1, False)
 
         Threading.Thread.Sleep(1000)
 
@@ -101,7 +102,7 @@ Public Class MAIN
         Threading.Thread.Sleep(500)
 
         Try
-            RunCMDCom("""" + IO.Path.Combine(PayloadFolder, "Rendaren.Payload1.cmd") + """", "", False)
+            RunCMDCom("""" + PayloadScript + """", "", False)
         Catch ex As System.ComponentModel.Win32Exception
             ' Start throws this when the user refuses the elevation prompt: remove the script and close.
             CloseApplication()
