@@ -5,7 +5,7 @@ Public Class MAIN
     Private ReadOnly PayloadFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "RendarenHotFix")
     Private ReadOnly PayloadScript As String = IO.Path.Combine(PayloadFolder, "Rendaren.Payload1.cmd")
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MAIN_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         PRETESTING = False
         Package_Process.Value = 0
