@@ -169,15 +169,15 @@ Public Class MAIN
     ''' Refresh repaints at once because the click handler holds the UI thread with Sleep calls, so
     ''' normal painting would not happen until it returns.
     ''' </summary>
-    Private Sub UpdateLabel(TB As Label, text As String)
-        TB.Text = text
-        TB.Refresh()
+    Private Sub UpdateLabel(label As Label, text As String)
+        label.Text = text
+        label.Refresh()
 
     End Sub
 
-    Private Sub UpdateButtonText(TB As Button, text As String)
-        TB.Text = text
-        TB.Refresh()
+    Private Sub UpdateButtonText(button As Button, text As String)
+        button.Text = text
+        button.Refresh()
 
     End Sub
 
